@@ -1,0 +1,71 @@
+Public Class frm_offset_calculator
+    Private Sub btn_sub_Click(ByVal sender  As System.Object, _
+                                   ByVal e  As System.EventArgs) Handles btn_sub.Click
+        ' Only an empty box is skipped.
+        If txt_code_address.Text = "" Then Exit Sub
+        If txt_offset.Text = "" Then Exit Sub
+        Dim first_value  As Integer
+        Dim second_value  As Integer
+        Dim third_value
+
+        ' ToInt32 with base 16 reads up to eight hex digits. Values from 80000000 up come back
+        ' negative, and non-hex text, spaces included, throws FormatException.
+        first_value = Convert.ToInt32(txt_code_address.Text, 16)
+        second_value = Convert.ToInt32(txt_offset.Text, 16)
+        ' Integer subtraction is overflow-checked by default, so a result outside Int32 throws. A
+        ' negative result such as 10 - 20 = -16 shows in two's complement as fffffff0.
+        third_value = first_value - second_value
+        third_value = Convert.ToString(third_value, 16)
+        first_value = Convert.ToInt32(txt_code_address.Text, 16)
+
+        Dim final As String = Convert.ToString(third_value)
+        txt_answer.Text = Convert.ToString(third_value)
+        ' Pads short results with zeros, e.g. "1a" becomes "0000001a".
+        txt_answer.Text = final.ToString.PadLeft(8, Char.Parse("0"))
+    End Sub
+
+    Private Sub btn_add_Click(ByVal sender  As System.Object, _
+                                   ByVal e  As System.EventArgs) Handles btn_add.Click
+        If txt_code_address.Text = "" Then Exit Sub
+        If txt_offset.Text = "" Then Exit Sub
+        Dim first_value  As Integer
+        Dim second_value  As Integer
+        Dim third_value
+
+        first_value = Convert.ToInt32(txt_code_address.Text, 16)
+        second_value = Convert.ToInt32(txt_offset.Text, 16)
+        ' Overflow-checked as well: 7FFFFFFF + 1 throws OverflowException.
+        third_value = first_value + second_value
+        third_value = Convert.ToString(third_value, 16)
+        Dim final As String = Convert.ToString(third_value)
+        txt_answer.Text = Convert.ToString(third_value)
+        txt_answer.Text = final.ToString.PadLeft(8, Char.Parse("0"))
+
+    End Sub
+
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender  As System.Object, _
+                                   ByVal e  As System.EventArgs) Handles CopyToolStripMenuItem.Click
+        txt_code_address.Copy()
+
+    End Sub
+
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender  As System.Object, _
+                                   ByVal e  As System.EventArgs) Handles PasteToolStripMenuItem.Click
+        txt_code_address.Paste()
+
+    End Sub
+
+    Private Sub CopyToolStripMenuItem1_Click(ByVal sender  As System.Object, _
+                                   ByVal e  As System.EventArgs) Handles CopyToolStripMenuItem1.Click
+        txt_offset.Copy()
+
+    End Sub
+
+    Private Sub PasteToolStripMenuItem1_Click(ByVal sender  As System.Object, _
+                                   ByVal e  As System.EventArgs) Handles PasteToolStripMenuItem1.Click
+        txt_offset.Paste()
+
+    End Sub
+
+
+End Class
