@@ -77,6 +77,7 @@ Partial Class frm_offset_calculator
         '
         'txt_offset
         '
+        Me.txt_offset.ContextMenuStrip = Me.con_offset
         Me.txt_offset.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.txt_offset.Location = New System.Drawing.Point(15, 64)
         Me.txt_offset.MaxLength = 8

@@ -80,6 +80,21 @@ Public Class OffsetCalculatorTests
     End Sub
 
     <Fact>
+    Public Sub OffsetMenu_CopiesAndPastes()
+        Using form As frm_offset_calculator = ShownForm()
+            Dim menu As ContextMenuStrip = form.txt_offset.ContextMenuStrip
+            Clipboard.SetText("20")
+            menu.Items(1).PerformClick()
+            Assert.Equal("20", form.txt_offset.Text)
+
+            form.txt_offset.Text = "abcd"
+            form.txt_offset.Select(2, 2)
+            menu.Items(0).PerformClick()
+            Assert.Equal("cd", Clipboard.GetText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BadInput_Throws()
         Using form As frm_offset_calculator = ShownForm()
             Assert.Throws(Of FormatException)(Function() Calculate("zz", "10", form.btn_add))
