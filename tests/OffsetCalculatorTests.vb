@@ -63,34 +63,31 @@ Public Class OffsetCalculatorTests
         End Using
     End Sub
 
+    ' Copy copies the box's selection and Paste pastes the clipboard, through the box's own menu.
+    Private Shared Sub AssertMenuCopiesAndPastes(ByVal box As TextBox)
+        Dim menu As ContextMenuStrip = box.ContextMenuStrip
+        box.Text = "80123456"
+        box.Select(0, 4)
+        menu.Items(0).PerformClick()
+        Assert.Equal("8012", Clipboard.GetText())
+
+        Clipboard.SetText("1a2b")
+        box.Text = ""
+        menu.Items(1).PerformClick()
+        Assert.Equal("1a2b", box.Text)
+    End Sub
+
     <Fact>
     Public Sub CodeAddressMenu_CopiesAndPastes()
         Using form As frm_offset_calculator = ShownForm()
-            Dim menu As ContextMenuStrip = form.txt_code_address.ContextMenuStrip
-            form.txt_code_address.Text = "80123456"
-            form.txt_code_address.Select(0, 4)
-            menu.Items(0).PerformClick()
-            Assert.Equal("8012", Clipboard.GetText())
-
-            Clipboard.SetText("1a2b")
-            form.txt_code_address.Text = ""
-            menu.Items(1).PerformClick()
-            Assert.Equal("1a2b", form.txt_code_address.Text)
+            AssertMenuCopiesAndPastes(form.txt_code_address)
         End Using
     End Sub
 
     <Fact>
     Public Sub OffsetMenu_CopiesAndPastes()
         Using form As frm_offset_calculator = ShownForm()
-            Dim menu As ContextMenuStrip = form.txt_offset.ContextMenuStrip
-            Clipboard.SetText("20")
-            menu.Items(1).PerformClick()
-            Assert.Equal("20", form.txt_offset.Text)
-
-            form.txt_offset.Text = "abcd"
-            form.txt_offset.Select(2, 2)
-            menu.Items(0).PerformClick()
-            Assert.Equal("cd", Clipboard.GetText())
+            AssertMenuCopiesAndPastes(form.txt_offset)
         End Using
     End Sub
 
