@@ -12,9 +12,9 @@ Public Class frm_offset_calculator
         ' negative, and non-hex text, spaces included, throws FormatException.
         first_value = Convert.ToInt32(txt_code_address.Text, 16)
         second_value = Convert.ToInt32(txt_offset.Text, 16)
-        ' Integer subtraction is overflow-checked by default, so a result outside Int32 throws. A
-        ' negative result such as 10 - 20 = -16 shows in two's complement as fffffff0.
-        third_value = first_value - second_value
+        ' Worked out in Long and kept to the low 32 bits, so the answer wraps as an address does:
+        ' 80000000 - 1 = 7fffffff, and 10 - 20 shows in two's complement as fffffff0.
+        third_value = (CLng(first_value) - second_value) And &HFFFFFFFFL
         third_value = Convert.ToString(third_value, 16)
         first_value = Convert.ToInt32(txt_code_address.Text, 16)
 
@@ -34,8 +34,8 @@ Public Class frm_offset_calculator
 
         first_value = Convert.ToInt32(txt_code_address.Text, 16)
         second_value = Convert.ToInt32(txt_offset.Text, 16)
-        ' Overflow-checked as well: 7FFFFFFF + 1 throws OverflowException.
-        third_value = first_value + second_value
+        ' Wraps in 32 bits as well: 7FFFFFFF + 1 = 80000000.
+        third_value = (CLng(first_value) + second_value) And &HFFFFFFFFL
         third_value = Convert.ToString(third_value, 16)
         Dim final As String = Convert.ToString(third_value)
         txt_answer.Text = Convert.ToString(third_value)

@@ -41,6 +41,7 @@ Public Class OffsetCalculatorTests
         Using form As frm_offset_calculator = ShownForm()
             Assert.Equal("80123466", Calculate("80123456", "10", form.btn_add))
             Assert.Equal("0000001a", Calculate("a", "10", form.btn_add))
+            Assert.Equal("80000000", Calculate("7FFFFFFF", "1", form.btn_add))
         End Using
     End Sub
 
@@ -49,6 +50,7 @@ Public Class OffsetCalculatorTests
         Using form As frm_offset_calculator = ShownForm()
             Assert.Equal("80123446", Calculate("80123456", "10", form.btn_sub))
             Assert.Equal("fffffff0", Calculate("10", "20", form.btn_sub))
+            Assert.Equal("7fffffff", Calculate("80000000", "1", form.btn_sub))
         End Using
     End Sub
 
@@ -95,8 +97,6 @@ Public Class OffsetCalculatorTests
     Public Sub BadInput_Throws()
         Using form As frm_offset_calculator = ShownForm()
             Assert.Throws(Of FormatException)(Function() Calculate("zz", "10", form.btn_add))
-            Assert.Throws(Of OverflowException)(Function() Calculate("7FFFFFFF", "1", form.btn_add))
-            Assert.Throws(Of OverflowException)(Function() Calculate("80000000", "1", form.btn_sub))
         End Using
     End Sub
 End Class
