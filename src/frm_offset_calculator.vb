@@ -9,9 +9,14 @@ Public Class frm_offset_calculator
         Dim third_value
 
         ' ToInt32 with base 16 reads up to eight hex digits. Values from 80000000 up come back
-        ' negative, and non-hex text, spaces included, throws FormatException.
-        first_value = Convert.ToInt32(txt_code_address.Text, 16)
-        second_value = Convert.ToInt32(txt_offset.Text, 16)
+        ' negative. Text that is not hex, a space or a minus sign included, clears the answer.
+        Try
+            first_value = Convert.ToInt32(txt_code_address.Text, 16)
+            second_value = Convert.ToInt32(txt_offset.Text, 16)
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+            txt_answer.Text = ""
+            Exit Sub
+        End Try
         ' Worked out in Long and kept to the low 32 bits, so the answer wraps as an address does:
         ' 80000000 - 1 = 7fffffff, and 10 - 20 shows in two's complement as fffffff0.
         third_value = (CLng(first_value) - second_value) And &HFFFFFFFFL
@@ -32,8 +37,13 @@ Public Class frm_offset_calculator
         Dim second_value  As Integer
         Dim third_value
 
-        first_value = Convert.ToInt32(txt_code_address.Text, 16)
-        second_value = Convert.ToInt32(txt_offset.Text, 16)
+        Try
+            first_value = Convert.ToInt32(txt_code_address.Text, 16)
+            second_value = Convert.ToInt32(txt_offset.Text, 16)
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+            txt_answer.Text = ""
+            Exit Sub
+        End Try
         ' Wraps in 32 bits as well: 7FFFFFFF + 1 = 80000000.
         third_value = (CLng(first_value) + second_value) And &HFFFFFFFFL
         third_value = Convert.ToString(third_value, 16)

@@ -94,9 +94,14 @@ Public Class OffsetCalculatorTests
     End Sub
 
     <Fact>
-    Public Sub BadInput_Throws()
+    Public Sub NonHexText_ClearsTheAnswer()
         Using form As frm_offset_calculator = ShownForm()
-            Assert.Throws(Of FormatException)(Function() Calculate("zz", "10", form.btn_add))
+            For Each button As Button In New Button() {form.btn_add, form.btn_sub}
+                form.txt_answer.Text = "12345678"
+                Assert.Equal("", Calculate("zz", "10", button))
+                form.txt_answer.Text = "12345678"
+                Assert.Equal("", Calculate("80123456", "-10", button))
+            Next
         End Using
     End Sub
 End Class
