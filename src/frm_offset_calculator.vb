@@ -6,7 +6,7 @@ Public Class frm_offset_calculator
         If txt_offset.Text = "" Then Exit Sub
         Dim first_value  As Integer
         Dim second_value  As Integer
-        Dim third_value
+        Dim third_value As Long
 
         ' ToInt32 with base 16 reads up to eight hex digits. Values from 80000000 up come back
         ' negative. Text that is not hex, a space or a minus sign included, clears the answer.
@@ -20,13 +20,9 @@ Public Class frm_offset_calculator
         ' Worked out in Long and kept to the low 32 bits, so the answer wraps as an address does:
         ' 80000000 - 1 = 7fffffff, and 10 - 20 shows in two's complement as fffffff0.
         third_value = (CLng(first_value) - second_value) And &HFFFFFFFFL
-        third_value = Convert.ToString(third_value, 16)
-        first_value = Convert.ToInt32(txt_code_address.Text, 16)
 
-        Dim final As String = Convert.ToString(third_value)
-        txt_answer.Text = Convert.ToString(third_value)
         ' Pads short results with zeros, e.g. "1a" becomes "0000001a".
-        txt_answer.Text = final.ToString.PadLeft(8, Char.Parse("0"))
+        txt_answer.Text = Convert.ToString(third_value, 16).PadLeft(8, "0"c)
     End Sub
 
     Private Sub btn_add_Click(ByVal sender  As System.Object, _
@@ -35,7 +31,7 @@ Public Class frm_offset_calculator
         If txt_offset.Text = "" Then Exit Sub
         Dim first_value  As Integer
         Dim second_value  As Integer
-        Dim third_value
+        Dim third_value As Long
 
         Try
             first_value = Convert.ToInt32(txt_code_address.Text, 16)
@@ -46,10 +42,7 @@ Public Class frm_offset_calculator
         End Try
         ' Wraps in 32 bits as well: 7FFFFFFF + 1 = 80000000.
         third_value = (CLng(first_value) + second_value) And &HFFFFFFFFL
-        third_value = Convert.ToString(third_value, 16)
-        Dim final As String = Convert.ToString(third_value)
-        txt_answer.Text = Convert.ToString(third_value)
-        txt_answer.Text = final.ToString.PadLeft(8, Char.Parse("0"))
+        txt_answer.Text = Convert.ToString(third_value, 16).PadLeft(8, "0"c)
 
     End Sub
 
